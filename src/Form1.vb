@@ -133,6 +133,9 @@ Public Class Form1
         SelectedForDeletion.Reverse()
 
         'Step 3: Remove from grid(visual) & datatable; index 0 is the first row in datatable
+        ' Commit the checkbox edit still pending in the grid first, or it lands on the row that
+        ' moves into the removed row's place.
+        Me.grdShowHidden.EndEdit()
         For each_Deletion As Int16 = 0 To SelectedForDeletion.Count - 1
             ' The list is descending at this point, so removing a higher index never shifts a
             ' lower one still to come. Ticked rows 1 and 3 give [3, 1]: removing 3 and then 1
