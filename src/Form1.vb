@@ -57,7 +57,7 @@ Public Class Form1
             FolderToHide = FolderBrowserDialog1.SelectedPath
             FolderToHide = FolderToHide.TrimEnd()
             Dim di As New System.IO.DirectoryInfo(FolderToHide)
-            di.Attributes = IO.FileAttributes.Hidden
+            di.Attributes = di.Attributes Or IO.FileAttributes.Hidden
             ' The overload without arguments reads FolderToHide, so that field must be set before
             ' this call.
             AddToTable()
@@ -122,7 +122,8 @@ Public Class Form1
                 'Unhide file
                 Dim di As New System.IO.DirectoryInfo(FolderPath)
                 ' Clears only the Hidden bit and keeps the folder's other attributes.
-                di.Attributes = di.Attributes And Not System.IO.FileAttributes.Hidden
+                ' A folder deleted since it was listed has nothing to unhide; its row is removed as well.
+                If di.Exists Then di.Attributes = di.Attributes And Not System.IO.FileAttributes.Hidden
                 'Add reference
                 SelectedForDeletion.Add(EachRowIndex)
 
@@ -182,14 +183,15 @@ Public Class Form1
     'Functions for grid checkbox
     Private Sub grdShowHidden_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles grdShowHidden.CellContentClick
         'Ensure to click on the check box cell
-        If e.ColumnIndex = 1 Then
+        If e.ColumnIndex = 1 AndAlso e.RowIndex >= 0 Then
             'Manual check/uncheck
-            If HiddenTable.Rows(e.RowIndex).Item(1) = True Then
+            ' The grid shows the table's DefaultView, so its row index is the view's, sorted or not.
+            If HiddenTable.DefaultView(e.RowIndex).Item(1) = True Then
                 ' Column 1 backs the checkbox column, so toggling the table value updates the
                 ' grid.
-                HiddenTable.Rows(e.RowIndex).Item(1) = False
+                HiddenTable.DefaultView(e.RowIndex).Item(1) = False
             Else
-                HiddenTable.Rows(e.RowIndex).Item(1) = True
+                HiddenTable.DefaultView(e.RowIndex).Item(1) = True
             End If
         End If
     End Sub

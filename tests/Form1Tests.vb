@@ -30,22 +30,28 @@ Public Class Form1Tests
 
     <Fact>
     Sub ClickingTheBoxTicksAndClickingAgainUnticks()
-        File.WriteAllLines(Locked, {"/one"})
+        File.WriteAllLines(Locked, {"/one", "/two"})
         Dim form = Open()
         ClickBox(form, 0)
-        Assert.Equal({"/one|True"}, Rows(form))
+        Assert.Equal({"/one|True", "/two|False"}, Rows(form))
         ClickBox(form, 0)
-        Assert.Equal({"/one|False"}, Rows(form))
+        Assert.Equal({"/one|False", "/two|False"}, Rows(form))
+        ' Once the grid is sorted, the box ticks the row shown, not the row at that place in the table.
+        form.grdShowHidden.Sort(form.grdShowHidden.Columns(0), ComponentModel.ListSortDirection.Descending)
+        ClickBox(form, 0)
+        Assert.Equal({"/two|True", "/one|False"}, Rows(form))
         form.Close()
     End Sub
 
     <Fact>
     Sub UnhideRemovesExactlyTheTickedRows()
-        Dim folders = {NewFolder("a"), NewFolder("b"), NewFolder("c")}
+        ' The third was deleted after it was listed: there is nothing left to unhide, and its row goes too.
+        Dim folders = {NewFolder("a"), NewFolder("b"), Path.Combine(Work, "deleted"), NewFolder("c")}
         File.WriteAllLines(Locked, folders)
         Dim form = Open()
         ClickBox(form, 0)
         ClickBox(form, 2)
+        ClickBox(form, 3)
         form.unhide.PerformClick()
         Assert.Equal({folders(1) & "|False"}, Rows(form))
         form.Close()
