@@ -228,8 +228,7 @@ Public Class Form1
 
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
 
-        Dim UpdaterProcess As System.Diagnostics.Process
-        UpdaterProcess = System.Diagnostics.Process.Start("http://www.meltabex.example/hdir.html")
+        System.Diagnostics.Process.Start("http://www.meltabex.example/hdir.html")
 
     End Sub
 End Class
